@@ -73,7 +73,7 @@ non, sen, aen, fa, sad, qaf, ra, shen, taa, tha, ka, thal, dhad, za, gen As Inte
 			ElseIf c = "ء" Then
 				NumRe += hamza
 			ElseIf c = "ؤ" Then
-				NumRe += waw
+				NumRe += wawhamza
 			ElseIf c = "ئ" Then
 				NumRe += yahamza
 			ElseIf c = "ى" Then
@@ -196,7 +196,7 @@ non, sen, aen, fa, sad, qaf, ra, shen, taa, tha, ka, thal, dhad, za, gen As Inte
 			ElseIf c = "ء" Then
 				NumRe += hamza
 			ElseIf c = "ؤ" Then
-				NumRe += waw
+				NumRe += wawhamza
 			ElseIf c = "ئ" Then
 				NumRe += yahamza
 			ElseIf c = "ى" Then
@@ -316,7 +316,7 @@ non, sen, aen, fa, sad, qaf, ra, shen, taa, tha, ka, thal, dhad, za, gen As Inte
 			ElseIf c = "ء" Then
 				NumRe += hamza
 			ElseIf c = "ؤ" Then
-				NumRe += waw
+				NumRe += wawhamza
 			ElseIf c = "ئ" Then
 				NumRe += yahamza
 			ElseIf c = "ى" Then
@@ -436,7 +436,7 @@ non, sen, aen, fa, sad, qaf, ra, shen, taa, tha, ka, thal, dhad, za, gen As Inte
 			ElseIf c = "ء" Then
 				NumRe += hamza
 			ElseIf c = "ؤ" Then
-				NumRe += waw
+				NumRe += wawhamza
 			ElseIf c = "ئ" Then
 				NumRe += yahamza
 			ElseIf c = "ى" Then
@@ -555,7 +555,7 @@ non, sen, aen, fa, sad, qaf, ra, shen, taa, tha, ka, thal, dhad, za, gen As Inte
 			ElseIf c = "ء" Then
 				NumRe += hamza
 			ElseIf c = "ؤ" Then
-				NumRe += waw
+				NumRe += wawhamza
 			ElseIf c = "ئ" Then
 				NumRe += yahamza
 			ElseIf c = "ى" Then
@@ -775,12 +775,13 @@ non, sen, aen, fa, sad, qaf, ra, shen, taa, tha, ka, thal, dhad, za, gen As Inte
 		Else
 			gen = Home.TX_1000.Text
 		End If
-		' yahamza has no box of its own and is not assigned here. It keeps the value set by the
-		' last scheme sub that ran, or 0 if none has run.
+		' yahamza has no box of its own: it shares TX_1_0 with hamza, as in every fixed table.
 		If String.IsNullOrWhiteSpace(Home.TX_1_0.Text) Then
 			hamza = 0
+			yahamza = 0
 		Else
 			hamza = Home.TX_1_0.Text
+			yahamza = Home.TX_1_0.Text
 		End If
 		If String.IsNullOrWhiteSpace(Home.TX_1_6.Text) Then
 			wawhamza = 0
@@ -813,7 +814,7 @@ non, sen, aen, fa, sad, qaf, ra, shen, taa, tha, ka, thal, dhad, za, gen As Inte
 			ElseIf c = "ء" Then
 				NumRe += hamza
 			ElseIf c = "ؤ" Then
-				NumRe += waw
+				NumRe += wawhamza
 			ElseIf c = "ئ" Then
 				NumRe += yahamza
 			ElseIf c = "ى" Then

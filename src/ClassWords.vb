@@ -5,8 +5,8 @@ Public Class ClassWords
         Dim Num = 1
 
         For I = Num To Len(Home.TX_InPut.Text)
-            ' Only spaces split words; tabs and line breaks count as word characters.
-            If Mid(Home.TX_InPut.Text, I, 1) <> " " Then
+            ' Any character at or below a space (tabs and line breaks too) splits words.
+            If Mid(Home.TX_InPut.Text, I, 1) > " " Then
                 count = count + 1
             Else
                 If count >= 2 Then
