@@ -32,11 +32,11 @@ Friend Module Drive
     ''' <summary>
     ''' Runs the action, and while it runs waits for a dialog of type T to show, then hands it to
     ''' onShown (which should close it). Returns the dialog seen, or Nothing. A dialog that is still
-    ''' open a few seconds later is closed so that a broken OK fails the test instead of hanging it.
+    ''' open a few seconds later is closed and fails the test, instead of hanging it.
     ''' </summary>
     Friend Function WhenShown(Of T As Form)(action As Action, onShown As Action(Of T)) As T
         Dim seen As T = Nothing
-        Dim ticks = 0
+        Dim ticks = 0, stuck = False
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
@@ -47,6 +47,7 @@ Friend Module Drive
                     seen = open
                     onShown(open)
                 ElseIf ticks > 60 Then
+                    stuck = True
                     open.Close()
                 End If
             End Sub
@@ -57,6 +58,7 @@ Friend Module Drive
             timer.Stop()
             timer.Dispose()
         End Try
+        Assert.False(stuck, GetType(T).Name & " stayed open")
         Return seen
     End Function
 End Module
