@@ -122,7 +122,7 @@ Public Class JobTests
         Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
         For Each raised In {"OnMouseEnter", "OnMouseDown", "OnMouseUp", "OnMouseLeave"}
             button.Image = Nothing
-            Raise(button, raised, If(raised.Contains("Down") Or raised.Contains("Up"), mouse, EventArgs.Empty))
+            Raise(button, raised, mouse)
             Assert.NotNull(button.Image)
         Next
     End Sub
