@@ -2,20 +2,25 @@
 Public Class RuleTests
 
     <Fact>
-    Public Sub CustomTableCountsABlankBoxAsZeroAndValuesBothHamzasFromTheHamzaBox()
+    Public Sub CustomTableCountsABlankBoxAsZeroAndValuesEachHamzaFromItsBox()
+        Home.RD_1.Checked = True
+        Calculate("ئ")
         Home.RD_6.Checked = True
         Home.TX_2.Text = "2"
         Home.TX_1_0.Text = "5"
-        ' ك's box (TX_20) stays blank.
-        Calculate("بكئء")
-        Assert.Equal("12", Home.LB_NumRe.Text)
+        Home.TX_1_6.Text = "7"
+        ' ك's box (TX_20) and و's box (TX_6) stay blank.
+        Calculate("بكئءؤ")
+        Assert.Equal("19", Home.LB_NumRe.Text)
     End Sub
 
     <Fact>
-    Public Sub WawWithHamzaAddsItsOwnValueNotWaws()
-        Home.RD_2.Checked = True
-        Calculate("ؤ")
-        Assert.Equal("1", Home.LB_NumRe.Text)
+    Public Sub WawWithHamzaAddsItsOwnValueNotWawsUnderEveryFixedTable()
+        For Each table In {Home.RD_1, Home.RD_2, Home.RD_3, Home.RD_4, Home.RD_5}
+            table.Checked = True
+            Calculate("ؤ")
+            Assert.Equal(If(table Is Home.RD_1, "57", "1"), Home.LB_NumRe.Text)
+        Next
     End Sub
 
     <Fact>
