@@ -1,35 +1,34 @@
 Public Class ClassWords
     Public Sub MyWords()
-        Dim N = 0
-        Dim count = 0, counts = 0
-        Dim Num = 1
+        Dim OneLetterWords = 0
+        Dim Letters = 0, Words = 0
 
-        For I = Num To Len(Home.TX_InPut.Text)
+        For I = 1 To Len(Home.TX_InPut.Text)
             ' Any character at or below a space (tabs and line breaks too) splits words.
             If Mid(Home.TX_InPut.Text, I, 1) > " " Then
-                count = count + 1
+                Letters = Letters + 1
             Else
-                If count >= 2 Then
-                    counts = counts + 1
-                    count = 0
+                If Letters >= 2 Then
+                    Words = Words + 1
+                    Letters = 0
                 Else
-                    If count = 1 Then
-                        N = N + 1
-                        count = 0
+                    If Letters = 1 Then
+                        OneLetterWords = OneLetterWords + 1
+                        Letters = 0
                     End If
                 End If
             End If
         Next
         ' The last word has no space after it, so it is counted here after the loop.
-        If count >= 2 Then
-            counts = counts + 1
+        If Letters >= 2 Then
+            Words = Words + 1
         End If
 
-        If count = 1 Then
-            N = N + 1
+        If Letters = 1 Then
+            OneLetterWords = OneLetterWords + 1
         End If
 
 
-        Home.LB_NumWd.Text = counts
+        Home.LB_NumWd.Text = Words
     End Sub
 End Class
