@@ -1,5 +1,5 @@
 ''' <summary>
-''' Holds one value per letter in shared fields. Each scheme sub (one to six) overwrites them, sums
+''' Holds one value per letter in its fields. Each scheme sub (one to six) overwrites them, sums
 ''' the text in Home.TX_InPut and writes the total to Home.LB_NumRe. Chars then reads the same
 ''' fields, so it shows subtotals for whichever scheme ran last.
 ''' </summary>

@@ -37,8 +37,8 @@ Partial Public Class Home
         TX_800.Text = 90
         TX_900.Text = 800
         TX_1000.Text = 900
-        ' In all three fixed tables TX_1_0 and TX_1_6 hold 1 and TX_5_400 holds 5. Only TX_1_10
-        ' differs between them.
+        ' In the fixed tables RD_2 to RD_5, TX_1_0 and TX_1_6 hold 1 and TX_5_400 holds 5. Only
+        ' TX_1_10 differs between them.
         TX_1_0.Text = 1
         TX_1_6.Text = 1
         TX_1_10.Text = 10

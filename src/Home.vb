@@ -108,8 +108,8 @@ Partial Public Class Home
     End Sub
 
     ''' <summary>
-    ''' The pressed image is set on MouseDown. Only the MouseEnter and MouseLeave handlers swap it
-    ''' back, so it stays until the pointer leaves or re-enters.
+    ''' The pressed image is set on MouseDown. The MouseUp, MouseEnter and MouseLeave handlers swap
+    ''' it back.
     ''' </summary>
     Private Sub PB_Exit_MouseDown(sender As Object, e As MouseEventArgs) Handles PB_Exit.MouseDown
         PB_Exit.Image = My.Resources.exit3
@@ -169,9 +169,8 @@ Partial Public Class Home
         TX_5_400.Text = 6
 
 
-        ' ReadOnly only blocks typing. Code can still assign Text, so picking the other option can
-        ' overwrite these values. Nothing shown sets ReadOnly back to False, so once either option
-        ' runs the boxes stay locked.
+        ' ReadOnly only blocks typing. Code can still assign Text, so picking another table can
+        ' overwrite these values. Only the RD_6 handler sets ReadOnly back to False.
         TX_1.ReadOnly = True
         TX_2.ReadOnly = True
         TX_3.ReadOnly = True
